@@ -10,8 +10,10 @@ Module Ui
     ''' <summary>What a modal dialog showed before it was answered.</summary>
     Class Reply
         Public Shown As Boolean
+        Public Done As Boolean
         Public Title As String
         Public Message As String
+        Public Dialog As Form
     End Class
 
     Function Start() As Form1
@@ -21,32 +23,47 @@ Module Ui
         Return f
     End Function
 
-    ''' <summary>Clicks a button as a user can: its tab page in front first.</summary>
-    Sub Press(ByVal b As Button)
+    ''' <summary>Clicks a button as a user can, its tab page in front first, or a menu item.</summary>
+    Sub Press(ByVal place As Object)
+        Dim b = TryCast(place, Button)
+        If b Is Nothing Then
+            CType(place, MenuItem).PerformClick()
+            Return
+        End If
         Dim page = TryCast(b.Parent, TabPage)
         If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = page
         Application.DoEvents()
         b.PerformClick()
     End Sub
 
+    ''' <summary>Selects a tab page and raises its TabControl's Click, as a user's click does.</summary>
+    Sub ClickTab(ByVal page As TabPage)
+        Dim tabs = CType(page.Parent, TabControl)
+        tabs.SelectedTab = page
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tabs, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>
-    ''' Arms a Timer that waits for the next modal dialog, types fileName into its File name box
-    ''' when one is given, and clicks the button that bears the text given.
+    ''' Arms a Timer that waits for the next modal dialog (the one after the dialog of an earlier
+    ''' reply, when given), types fileName into its File name box when one is given, and clicks
+    ''' the button that bears the text given.
     ''' </summary>
-    Function Answer(ByVal button As String, Optional ByVal fileName As String = Nothing) As Reply
+    Function Answer(ByVal button As String, Optional ByVal fileName As String = Nothing, Optional ByVal after As Reply = Nothing) As Reply
         Dim r As New Reply
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
-                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Modal)
+                               Dim d = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Modal AndAlso (after Is Nothing OrElse (after.Done AndAlso o IsNot after.Dialog)))
                                If d Is Nothing Then Return
                                t.Stop()
                                r.Shown = True
+                               r.Dialog = d
                                r.Title = d.Text
                                Dim text = d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                If text IsNot Nothing Then r.Message = text.GetValue(d)
                                Dim all = Descendants(d)
                                If fileName IsNot Nothing Then all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                                all.OfType(Of Button).First(Function(b) b.Text = button).PerformClick()
+                               r.Done = True
                            End Sub
         t.Start()
         Return r
