@@ -16,7 +16,12 @@ Module Ui
         Public Dialog As Form
     End Class
 
+    'Timers still waiting for a dialog that a failed test never showed; the next start stops them.
+    Private ReadOnly armed As New List(Of Timer)
+
     Function Start() As Form1
+        armed.ForEach(Sub(t) t.Stop())
+        armed.Clear()
         Dim f As New Form1
         f.Show()
         Application.DoEvents()
@@ -65,6 +70,7 @@ Module Ui
                                all.OfType(Of Button).First(Function(b) b.Text = button).PerformClick()
                                r.Done = True
                            End Sub
+        armed.Add(t)
         t.Start()
         Return r
     End Function
