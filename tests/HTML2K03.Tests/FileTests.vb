@@ -21,15 +21,15 @@ Public Class FileTests
     <Fact>
     Sub OpenLoadsTheChosenFileAndCancelLeavesTheEditor()
         Dim f = Start()
-        For Each open As Action In {New Action(AddressOf f.Button3.PerformClick), AddressOf f.MenuItem8.PerformClick, AddressOf f.MenuItem124.PerformClick}
+        For Each place As Object In {f.Button3, f.MenuItem8, f.MenuItem124}
             Dim file = Path.Combine(folder, Guid.NewGuid().ToString("N") & ".html")
             IO.File.WriteAllText(file, "<p>" & file & "</p>")
             Dim r = Answer("Open", file)
-            open()
+            Press(place)
             Assert.True(r.Shown)
             Assert.Equal("<p>" & file & "</p>", f.txthtml.Text)
             r = Answer("Cancel")
-            open()
+            Press(place)
             Assert.True(r.Shown)
             Assert.Equal("<p>" & file & "</p>", f.txthtml.Text)
         Next
@@ -39,15 +39,15 @@ Public Class FileTests
     <Fact>
     Sub SaveWritesTheEditorAndCancelWritesNothing()
         Dim f = Start()
-        For Each save As Action In {New Action(AddressOf f.Button4.PerformClick), AddressOf f.MenuItem9.PerformClick, AddressOf f.MenuItem125.PerformClick}
+        For Each place As Object In {f.Button4, f.MenuItem9, f.MenuItem125}
             Dim file = Path.Combine(folder, Guid.NewGuid().ToString("N") & ".html")
             f.txthtml.Text = "<p>" & file & "</p>"
             Dim r = Answer("Cancel", file)
-            save()
+            Press(place)
             Assert.True(r.Shown)
             Assert.False(IO.File.Exists(file))
             r = Answer("Save", file)
-            save()
+            Press(place)
             Assert.True(r.Shown)
             Assert.Equal("<p>" & file & "</p>", IO.File.ReadAllText(file))
         Next
@@ -107,9 +107,10 @@ Public Class FileTests
 
     <Fact>
     Sub CloseClosesTheWindow()
-        For Each close In {Function(f As Form1) New Action(AddressOf f.Button5.PerformClick), Function(f As Form1) New Action(AddressOf f.MenuItem10.PerformClick), Function(f As Form1) New Action(AddressOf f.MenuItem128.PerformClick)}
+        Dim places As New List(Of Func(Of Form1, Object)) From {Function(f) f.Button5, Function(f) f.MenuItem10, Function(f) f.MenuItem128}
+        For Each place In places
             Dim f = Start()
-            close(f)()
+            Press(place(f))
             Assert.True(f.IsDisposed)
         Next
     End Sub

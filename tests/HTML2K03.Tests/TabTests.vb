@@ -55,7 +55,6 @@ Public Class TabTests
         Assert.Equal("<html><b>web</b></html>", f.txthtml.Text)
         server.Join()
         listener.Stop()
-        f.tb1.Text = "http://127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port & "/page.html"
         Dim failure = Assert.ThrowsAny(Of Exception)(Sub() Press(f.Button19))
         Assert.Equal("Could not read html page, since an error happened!", failure.Message)
         Assert.IsType(Of WebException)(failure.InnerException)
