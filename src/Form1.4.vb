@@ -1959,7 +1959,7 @@ Partial Public Class Form1
         '
         Me.sfd1.DefaultExt = "html"
         Me.sfd1.FileName = "doc1"
-        Me.sfd1.Filter = """Html files|*.html"""
+        Me.sfd1.Filter = "Html files|*.html"
         '
         'ofd1
         '

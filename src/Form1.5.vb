@@ -150,7 +150,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        ofd1.Filter = "JPG Files(*.jpg)|*.jpg|All files(*.*)|*.*|BMP Files(*.bmp)|*.bmp" & Chr(34)
+        ofd1.Filter = "JPG Files(*.jpg)|*.jpg|All files(*.*)|*.*|BMP Files(*.bmp)|*.bmp"
+        ofd1.FileName = ""
         ofd1.ShowDialog()
         On Error Resume Next
         If ofd1.FileName = "" Then
@@ -222,7 +223,7 @@ Partial Public Class Form1
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         txthtml.SelectionColor = Color.DarkTurquoise
         ' Inserts the same text as MenuItem24, MenuItem25 and MenuItem48. Change them together.
-        txthtml.SelectedText = txthtml.SelectedText & "<table summary=" & Chr(34) & " width=" & Chr(34) & " border=" & Chr(34) & " frame=" & Chr(34) & " rules=" & Chr(34) & " cellspacing=" & Chr(34) & " cellpadding=" & Chr(34) & " align=" & Chr(34) & " bgcolor=" & Chr(34) & " background=" & Chr(34) & "></table>" & Chr(34)
+        txthtml.SelectedText = txthtml.SelectedText & "<table summary="""" width="""" border="""" frame="""" rules="""" cellspacing="""" cellpadding="""" align="""" bgcolor="""" background=""""></table>"
 
         txthtml.Focus()
         txthtml.SelectionColor = Color.Black
@@ -307,11 +308,16 @@ Partial Public Class Form1
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
 
-        ' The editor is cleared first. If GetHTMLPage throws, the exception leaves this handler
-        ' and the editor stays empty.
-        txthtml.Text = ""
-        ' The address typed into tb1 is passed on unchanged, with no check that it is well formed.
-        txthtml.Text = GetHTMLPage(tb1.Text)
+        ' The editor is cleared only once the page has been read. If GetHTMLPage throws, its
+        ' message is shown and the editor keeps its text.
+        Try
+            ' The address typed into tb1 is passed on unchanged, with no check that it is well formed.
+            Dim page As String = GetHTMLPage(tb1.Text)
+            txthtml.Text = ""
+            txthtml.Text = page
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
         txthtml.Focus()
     End Sub
 
@@ -349,16 +355,17 @@ Partial Public Class Form1
             web_req.Timeout = 120000
 
             ' Get a response.
-            Dim web_resp As WebResponse = web_req.GetResponse()
+            Using web_resp As WebResponse = web_req.GetResponse()
 
-            ' The body is decoded as UTF-7 whatever charset the server declares. The text put into
-            ' the editor depends on this choice, not on the page's own encoding.
-            Dim stream_reader As New _
-                System.IO.StreamReader(web_resp.GetResponseStream, System.Text.Encoding.UTF7)
-            Dim result As String = stream_reader.ReadToEnd()
-            ' Closing the reader also closes the response stream it wraps.
-            stream_reader.Close()
-            Return result
+                ' The body is decoded as UTF-8, or as the encoding a byte order mark at its start
+                ' names, whatever charset the server declares.
+                Dim stream_reader As New _
+                    System.IO.StreamReader(web_resp.GetResponseStream, System.Text.Encoding.UTF8)
+                Dim result As String = stream_reader.ReadToEnd()
+                ' Closing the reader also closes the response stream it wraps.
+                stream_reader.Close()
+                Return result
+            End Using
         Catch ex As Exception
             ' Callers see only this message. The original error is kept in InnerException.
             Throw New Exception("Could not read html page, since an error happened!", ex)
@@ -473,7 +480,7 @@ Partial Public Class Form1
     Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         txthtml.SelectionColor = Color.DarkTurquoise
-        txthtml.SelectedText = txthtml.SelectedText & "<table summary=" & Chr(34) & " width=" & Chr(34) & " border=" & Chr(34) & " frame=" & Chr(34) & " rules=" & Chr(34) & " cellspacing=" & Chr(34) & " cellpadding=" & Chr(34) & " align=" & Chr(34) & " bgcolor=" & Chr(34) & " background=" & Chr(34) & "></table>" & Chr(34)
+        txthtml.SelectedText = txthtml.SelectedText & "<table summary="""" width="""" border="""" frame="""" rules="""" cellspacing="""" cellpadding="""" align="""" bgcolor="""" background=""""></table>"
         txthtml.Focus()
 
     End Sub
@@ -488,7 +495,7 @@ Partial Public Class Form1
 
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         txthtml.SelectionColor = Color.DarkTurquoise
-        txthtml.SelectedText = txthtml.SelectedText & "<table summary=" & Chr(34) & " width=" & Chr(34) & " border=" & Chr(34) & " frame=" & Chr(34) & " rules=" & Chr(34) & " cellspacing=" & Chr(34) & " cellpadding=" & Chr(34) & " align=" & Chr(34) & " bgcolor=" & Chr(34) & " background=" & Chr(34) & "></table>" & Chr(34)
+        txthtml.SelectedText = txthtml.SelectedText & "<table summary="""" width="""" border="""" frame="""" rules="""" cellspacing="""" cellpadding="""" align="""" bgcolor="""" background=""""></table>"
 
         txthtml.Focus()
 
@@ -575,7 +582,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
-        ofd1.Filter = "JPG Files(*.jpg)|*.jpg|All files(*.*)|*.*|BMP Files(*.bmp)|*.bmp" & Chr(34)
+        ofd1.Filter = "JPG Files(*.jpg)|*.jpg|All files(*.*)|*.*|BMP Files(*.bmp)|*.bmp"
+        ofd1.FileName = ""
         ofd1.ShowDialog()
         On Error Resume Next
         If ofd1.FileName = "" Then
@@ -610,7 +618,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
-        txthtml.SelectedText = txthtml.SelectedText & "<base href="" target=" & Chr(34) & ">"
+        txthtml.SelectedText = txthtml.SelectedText & "<base href="""" target="""">"
         txthtml.Focus()
     End Sub
 
@@ -795,7 +803,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MenuItem31_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
-        ofd1.Filter = "JPG Files(*.jpg)|*.jpg|All files(*.*)|*.*|BMP Files(*.bmp)|*.bmp" & Chr(34)
+        ofd1.Filter = "JPG Files(*.jpg)|*.jpg|All files(*.*)|*.*|BMP Files(*.bmp)|*.bmp"
+        ofd1.FileName = ""
         ofd1.ShowDialog()
         On Error Resume Next
         If ofd1.FileName = "" Then
@@ -833,7 +842,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem37.Click
-        ofd1.Filter = "JPG Files(*.jpg)|*.jpg|All files(*.*)|*.*|BMP Files(*.bmp)|*.bmp" & Chr(34)
+        ofd1.Filter = "JPG Files(*.jpg)|*.jpg|All files(*.*)|*.*|BMP Files(*.bmp)|*.bmp"
+        ofd1.FileName = ""
         ofd1.ShowDialog()
         On Error Resume Next
         If ofd1.FileName = "" Then
@@ -921,7 +931,7 @@ Partial Public Class Form1
 
     Private Sub MenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem48.Click
         txthtml.SelectionColor = Color.DarkTurquoise
-        txthtml.SelectedText = txthtml.SelectedText & "<table summary=" & Chr(34) & " width=" & Chr(34) & " border=" & Chr(34) & " frame=" & Chr(34) & " rules=" & Chr(34) & " cellspacing=" & Chr(34) & " cellpadding=" & Chr(34) & " align=" & Chr(34) & " bgcolor=" & Chr(34) & " background=" & Chr(34) & "></table>" & Chr(34)
+        txthtml.SelectedText = txthtml.SelectedText & "<table summary="""" width="""" border="""" frame="""" rules="""" cellspacing="""" cellpadding="""" align="""" bgcolor="""" background=""""></table>"
 
         txthtml.Focus()
         txthtml.SelectionColor = Color.Black

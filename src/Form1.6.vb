@@ -46,7 +46,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MenuItem55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem55.Click
-        txthtml.SelectedText = txthtml.SelectedText + "<base href="" target="">"
+        txthtml.SelectedText = txthtml.SelectedText + "<base href="""" target="""">"
         txthtml.Focus()
     End Sub
 
@@ -246,6 +246,7 @@ Partial Public Class Form1
         ' Filter is read as label|pattern pairs: JPG, then all files, then BMP. It is set again
         ' here because the dialog is shared with MenuItem83.
         ofd1.Filter = "JPG Files(*.jpg)|*.jpg|All files(*.*)|*.*|BMP Files(*.bmp)|*.bmp"
+        ofd1.FileName = ""
         ofd1.ShowDialog()
         ' On Error Resume Next covers only the lines after it, not the dialog call above.
         On Error Resume Next
@@ -285,6 +286,7 @@ Partial Public Class Form1
     Private Sub MenuItem83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem83.Click
         ' Same filter and empty-name rule as MenuItem79.
         ofd1.Filter = "JPG Files(*.jpg)|*.jpg|All files(*.*)|*.*|BMP Files(*.bmp)|*.bmp"
+        ofd1.FileName = ""
         ofd1.ShowDialog()
         On Error Resume Next
         If ofd1.FileName = "" Then
@@ -371,7 +373,7 @@ Partial Public Class Form1
 
     Private Sub MenuItem97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem97.Click
         txthtml.SelectionColor = Color.DarkTurquoise
-        txthtml.SelectedText = txthtml.SelectedText + "<table summary="" width="" border="" frame="" rules="" cellspacing="" cellpadding="" align="" bgcolor="" background=""></table>"""
+        txthtml.SelectedText = txthtml.SelectedText + "<table summary="""" width="""" border="""" frame="""" rules="""" cellspacing="""" cellpadding="""" align="""" bgcolor="""" background=""""></table>"
         txthtml.Focus()
         txthtml.SelectionColor = Color.Black
     End Sub
@@ -421,7 +423,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MenuItem105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem105.Click
-        txthtml.SelectedText = txthtml.SelectedText + "<base href="" target="">"
+        txthtml.SelectedText = txthtml.SelectedText + "<base href="""" target="""">"
         txthtml.Focus()
     End Sub
 

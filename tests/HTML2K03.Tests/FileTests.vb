@@ -39,12 +39,14 @@ Public Class FileTests
     <Fact>
     Sub SaveWritesTheEditorAndCancelWritesNothing()
         Dim f = Start()
+        IO.File.WriteAllText(Path.Combine(folder, "old.html"), "")
+        f.sfd1.InitialDirectory = folder
         For Each place As Object In {f.Button4, f.MenuItem9, f.MenuItem125}
             Dim file = Path.Combine(folder, Guid.NewGuid().ToString("N") & ".html")
             f.txthtml.Text = "<p>" & file & "</p>"
             Dim r = Answer("Cancel", file)
             Press(place)
-            Assert.True(r.Shown)
+            Assert.Contains("old.html", r.Listed)
             Assert.False(IO.File.Exists(file))
             r = Answer("Save", file)
             Press(place)

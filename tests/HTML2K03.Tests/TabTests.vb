@@ -44,7 +44,7 @@ Public Class TabTests
                                          Dim reader As New StreamReader(stream)
                                          Do While reader.ReadLine() <> ""
                                          Loop
-                                         Dim reply = Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Type: text/html" & vbCrLf & vbCrLf & "<html><b>web</b></html>")
+                                         Dim reply = Encoding.UTF8.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Content-Type: text/html" & vbCrLf & vbCrLf & "<html><b>web+page é</b></html>")
                                          stream.Write(reply, 0, reply.Length)
                                      End Using
                                  End Sub)
@@ -52,13 +52,13 @@ Public Class TabTests
         Dim f = Start()
         f.tb1.Text = "http://127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port & "/page.html"
         Press(f.Button19)
-        Assert.Equal("<html><b>web</b></html>", f.txthtml.Text)
+        Assert.Equal("<html><b>web+page é</b></html>", f.txthtml.Text)
         server.Join()
         listener.Stop()
-        Dim failure = Assert.ThrowsAny(Of Exception)(Sub() Press(f.Button19))
-        Assert.Equal("Could not read html page, since an error happened!", failure.Message)
-        Assert.IsType(Of WebException)(failure.InnerException)
-        Assert.Equal("", f.txthtml.Text)
+        Dim r = Answer("OK")
+        Press(f.Button19)
+        Assert.Equal("Could not read html page, since an error happened!", r.Message)
+        Assert.Equal("<html><b>web+page é</b></html>", f.txthtml.Text)
         f.Close()
     End Sub
 

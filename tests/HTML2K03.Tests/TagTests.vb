@@ -50,7 +50,7 @@ Public Class TagTests
     <Fact>
     Sub TableTags()
         Dim f = Start()
-        Inserts(f, "<table summary="" width="" border="" frame="" rules="" cellspacing="" cellpadding="" align="" bgcolor="" background=""></table>""", Color.DarkTurquoise, f.Button11, f.MenuItem48, f.MenuItem97)
+        Inserts(f, "<table summary="""" width="""" border="""" frame="""" rules="""" cellspacing="""" cellpadding="""" align="""" bgcolor="""" background=""""></table>", Color.DarkTurquoise, f.Button11, f.MenuItem48, f.MenuItem97)
         Inserts(f, "<table border = 4></table>", Color.DarkBlue, f.Button12)
         Inserts(f, "<table></table>", Color.DarkBlue, f.MenuItem49, f.MenuItem98)
         Inserts(f, "<tr></tr>", Color.DarkOrange, f.Button13, f.MenuItem50, f.MenuItem99)
@@ -67,7 +67,7 @@ Public Class TagTests
         Dim f = Start()
         Inserts(f, "<frameset></frameset>", Color.Empty, f.Button29, f.MenuItem53, f.MenuItem103)
         Inserts(f, "<frame>", Color.Empty, f.Button30, f.MenuItem54, f.MenuItem104)
-        Inserts(f, "<base href="" target="">", Color.Empty, f.Button31, f.MenuItem55, f.MenuItem105)
+        Inserts(f, "<base href="""" target="""">", Color.Empty, f.Button31, f.MenuItem55, f.MenuItem105)
         Inserts(f, "<iframe></iframe>", Color.Empty, f.Button32, f.MenuItem56, f.MenuItem106)
         Inserts(f, "<noframes></noframes>", Color.Empty, f.Button33, f.MenuItem57, f.MenuItem107)
         f.Close()
@@ -116,6 +116,13 @@ Public Class TagTests
             Press(places(i)(f))
             Assert.True(r.Shown)
             Assert.Equal(If(i < 3, "x<img src=""../sky.jpg"">", "x<body background =""../sky.jpg"">"), f.txthtml.Text)
+            'A later Cancel does not bring the earlier pick back.
+            Dim text = f.txthtml.Text
+            cancel = Answer("Cancel")
+            message = Answer("OK", after:=cancel)
+            Press(places(i)(f))
+            Assert.Equal("No Image was selected", message.Message)
+            Assert.Equal(text, f.txthtml.Text)
             f.Close()
         Next
     End Sub

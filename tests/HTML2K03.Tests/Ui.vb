@@ -14,6 +14,7 @@ Module Ui
         Public Title As String
         Public Message As String
         Public Dialog As Form
+        Public Listed As List(Of String)
     End Class
 
     'Timers still waiting for a dialog that a failed test never showed; the next start stops them.
@@ -66,6 +67,7 @@ Module Ui
                                Dim text = d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                If text IsNot Nothing Then r.Message = text.GetValue(d)
                                Dim all = Descendants(d)
+                               r.Listed = all.OfType(Of ListView).SelectMany(Function(v) v.Items.Cast(Of ListViewItem)).Select(Function(i) i.Text).ToList()
                                If fileName IsNot Nothing Then all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                                all.OfType(Of Button).First(Function(b) b.Text = button).PerformClick()
                                r.Done = True
