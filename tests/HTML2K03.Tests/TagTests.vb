@@ -105,24 +105,23 @@ Public Class TagTests
         Dim places As New List(Of Func(Of Form1, Object)) From {Function(f) f.Button6, Function(f) f.MenuItem37, Function(f) f.MenuItem83, Function(f) f.Button28, Function(f) f.MenuItem31, Function(f) f.MenuItem79}
         For i = 0 To 5
             Dim f = Start()
+            Dim cancelShowsTheMessage = Sub()
+                                            Dim text = f.txthtml.Text
+                                            Dim cancel = Answer("Cancel")
+                                            Dim message = Answer("OK", after:=cancel)
+                                            Press(places(i)(f))
+                                            Assert.Equal("No Image was selected", message.Message)
+                                            Assert.Equal(text, f.txthtml.Text)
+                                        End Sub
             f.txthtml.Text = "x"
             f.txthtml.Select(1, 0)
-            Dim cancel = Answer("Cancel")
-            Dim message = Answer("OK", after:=cancel)
-            Press(places(i)(f))
-            Assert.Equal("No Image was selected", message.Message)
-            Assert.Equal("x", f.txthtml.Text)
+            cancelShowsTheMessage()
             Dim r = Answer("Open", image)
             Press(places(i)(f))
             Assert.True(r.Shown)
             Assert.Equal(If(i < 3, "x<img src=""../sky.jpg"">", "x<body background =""../sky.jpg"">"), f.txthtml.Text)
             'A later Cancel does not bring the earlier pick back.
-            Dim text = f.txthtml.Text
-            cancel = Answer("Cancel")
-            message = Answer("OK", after:=cancel)
-            Press(places(i)(f))
-            Assert.Equal("No Image was selected", message.Message)
-            Assert.Equal(text, f.txthtml.Text)
+            cancelShowsTheMessage()
             f.Close()
         Next
     End Sub
