@@ -289,11 +289,11 @@ Partial Public Class Form1
 
     Private Sub MenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem13.Click
 
-        Dim wht As New Form2
-        wht.ShowDialog(Me)
+        Dim about As New Form2
+        about.ShowDialog(Me)
         ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here once
         ' the dialog returns.
-        wht.Dispose()
+        about.Dispose()
 
     End Sub
 

@@ -167,13 +167,13 @@ Partial Public Class Form1
     ''' open. MenuItem4 and MenuItem77 do the same.
     ''' </summary>
     Private Sub Button34_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
-        Dim html15 As New Form3
-        html15.Show()
+        Dim wizard As New Form3
+        wizard.Show()
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
-        Dim html15 As New Form3
-        html15.Show()
+        Dim wizard As New Form3
+        wizard.Show()
     End Sub
 
     Private Sub MenuItem15_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -201,8 +201,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MenuItem77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem77.Click
-        Dim html15 As New Form3
-        html15.Show()
+        Dim wizard As New Form3
+        wizard.Show()
     End Sub
 
     Private Sub MenuItem124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem124.Click
@@ -610,9 +610,7 @@ Partial Public Class Form1
     ''' TabControl2.Visible.
     ''' </summary>
     Private Sub MenuItem60_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem60.Click
-        Dim html16 As Boolean
-        html16 = TabControl2.Visible
-        If html16 = True Then
+        If TabControl2.Visible = True Then
             TabControl2.Visible = False
             MenuItem60.Checked = False
             ' Jump past the show branch so hiding is not undone in the same click.
