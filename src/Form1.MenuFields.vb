@@ -3,10 +3,6 @@ Partial Public Class Form1
 
 #Region " Windows Form Designer generated code "
 
-   ''' <summary>
-   ''' WithEvents lets methods declared with Handles on these items receive their events. Renaming
-   ''' or removing a field here breaks every Handles clause that names it at compile time.
-   ''' </summary>
    Friend WithEvents MenuItem115 As System.Windows.Forms.MenuItem
    Friend WithEvents MenuItem116 As System.Windows.Forms.MenuItem
    Friend WithEvents MenuItem117 As System.Windows.Forms.MenuItem
@@ -23,14 +19,7 @@ Partial Public Class Form1
    Friend WithEvents MenuItem127 As System.Windows.Forms.MenuItem
    Friend WithEvents MenuItem128 As System.Windows.Forms.MenuItem
    Friend WithEvents MenuItem129 As System.Windows.Forms.MenuItem
-   ''' <summary>
-   ''' Assigning a new ColorDialog to this field moves its Handles-bound handlers to the new
-   ''' instance, because WithEvents rewires on assignment.
-   ''' </summary>
    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
-   ''' <summary>
-   ''' Friend scope lets any code in the same assembly reach these controls.
-   ''' </summary>
    Friend WithEvents Button48 As System.Windows.Forms.Button
    Friend WithEvents MenuItem30 As System.Windows.Forms.MenuItem
    Friend WithEvents MenuItem32 As System.Windows.Forms.MenuItem

@@ -2,19 +2,9 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region " Windows Form Designer generated code "
-    ''' <summary>
-    ''' WithEvents lets handlers bind to these fields through Handles clauses. Assigning a different
-    ''' control to a field moves those handlers to the new instance, and setting it to Nothing
-    ''' detaches them. Friend makes each control reachable from any code in the assembly, not only
-    ''' this form.
-    ''' </summary>
     Friend WithEvents Button45 As System.Windows.Forms.Button
     Friend WithEvents Button46 As System.Windows.Forms.Button
     Friend WithEvents Button47 As System.Windows.Forms.Button
-    ''' <summary>
-    ''' MenuItem belongs to the older Menu family, so these items can only be hosted by a MainMenu,
-    ''' a ContextMenu or another MenuItem, never by a MenuStrip.
-    ''' </summary>
     Friend WithEvents MenuItem63 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem64 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem65 As System.Windows.Forms.MenuItem

@@ -4,18 +4,7 @@ Imports System.Windows.Forms
 Partial Public Class Form1
 Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' These fields are declared WithEvents so that any method with a Handles clause naming one of
-    ''' them receives that control's events. Assigning a different object to one of these fields
-    ''' moves those handlers onto the new object. Setting a field to Nothing detaches them, so the
-    ''' old control stops raising into this form.
-    ''' </summary>
     Friend WithEvents MenuItem29 As System.Windows.Forms.MenuItem
-    ''' <summary>
-    ''' Unlike the buttons and tab pages, this dialog and the print dialog below are components
-    ''' rather than controls. They never appear in a Controls collection, so code that walks the
-    ''' form's controls will not reach them.
-    ''' </summary>
     Friend WithEvents ofd1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents StatusBarPanel4 As System.Windows.Forms.StatusBarPanel
     Friend WithEvents Button22 As System.Windows.Forms.Button
